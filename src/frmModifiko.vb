@@ -127,6 +127,37 @@ Public Class frmModifiko
         rowheader("frmModifiko")
     End Sub
 
+    Private Sub showitems()
+
+        Dim dta As OleDbDataAdapter
+        Dim dt As DataTable
+
+        dt = New DataTable
+        con.Open()
+        dta = New OleDbDataAdapter("Select * from klient", con)
+        dta.Fill(dt)
+        con.Close()
+        DataGridView1.DataSource = dt.DefaultView
+
+    End Sub
+
+    Private Sub selektokerko()
+        txtKerkoF.Select()
+    End Sub
+
+    Private Sub Language()
+
+        If Thread.CurrentThread.CurrentUICulture.Name <> "sq-AL" Then
+            Me.Text = "Modify"
+            lblModifikoKlient.Text = "MODIFY CLIENT"
+            lblEmerOseMbiemer.Text = "Name or Surname"
+            btnKerko.Text = "SEARCH"
+            btnAfishojiTeGjithe.Text = "SHOW ALL"
+            lblShenim.Text = "( DOUBLE-CLICK THE CLIENT YOU WANT TO MODIFY ! )"
+        End If
+
+    End Sub
+
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         Try
 
