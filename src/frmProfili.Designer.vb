@@ -31,6 +31,7 @@ Partial Class frmProfili
         Me.lblPaguar = New System.Windows.Forms.Label
         Me.dtpPaguar = New System.Windows.Forms.DateTimePicker
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.btnRuaj = New System.Windows.Forms.Button
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -114,6 +115,15 @@ Partial Class frmProfili
         Me.PictureBox1.TabIndex = 8
         Me.PictureBox1.TabStop = False
         '
+        'btnRuaj
+        '
+        Me.btnRuaj.Location = New System.Drawing.Point(200, 225)
+        Me.btnRuaj.Name = "btnRuaj"
+        Me.btnRuaj.Size = New System.Drawing.Size(100, 28)
+        Me.btnRuaj.TabIndex = 9
+        Me.btnRuaj.Text = "RUAJ"
+        Me.btnRuaj.UseVisualStyleBackColor = True
+        '
         'frmProfili
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -128,6 +138,7 @@ Partial Class frmProfili
         Me.Controls.Add(Me.lblPaguar)
         Me.Controls.Add(Me.dtpPaguar)
         Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.btnRuaj)
         Me.Name = "frmProfili"
         Me.Text = "Profili"
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -144,5 +155,6 @@ Partial Class frmProfili
     Friend WithEvents lblPaguar As System.Windows.Forms.Label
     Friend WithEvents dtpPaguar As System.Windows.Forms.DateTimePicker
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnRuaj As System.Windows.Forms.Button
 
 End Class

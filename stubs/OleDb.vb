@@ -46,6 +46,10 @@ Namespace Global.System.Data.OleDb
             Next
             Return cmd
         End Function
+
+        Public Function ExecuteNonQuery() As Integer
+            Return Sqlite().ExecuteNonQuery()
+        End Function
     End Class
 
     Public Class OleDbDataAdapter

@@ -140,6 +140,28 @@ Public Class FrmModifikoTests
     End Sub
 
     <Fact>
+    Public Sub Save_WritesTheEditedClientToItsRowOfKlient()
+        DoubleClick(OpenList(3).DataGridView1, 1)
+        Dim profile As frmProfili = frmMain.MdiChildren.Single()
+        profile.txtMbiemer.Text = "Kolaj"
+        profile.dtpPaguar.Value = New Date(2026, 12, 31)
+        Dim closeMessage As New Timer With {.Interval = 300}
+        AddHandler closeMessage.Tick, Sub()
+                                          closeMessage.Stop()
+                                          Application.OpenForms(Application.OpenForms.Count - 1).Close()
+                                      End Sub
+        closeMessage.Start()
+
+        profile.btnRuaj.PerformClick()
+
+        Dim list As New frmModifiko
+        list.MdiParent = frmMain
+        list.Show()
+        Assert.Equal({"Hoxha", "Kolaj", "Meta"}, Cells(list.DataGridView1, 2))
+        Assert.Equal(New Date(2026, 12, 31), list.DataGridView1.Rows(1).Cells(4).Value)
+    End Sub
+
+    <Fact>
     Public Sub FreeVersion_WithFourClientsShowsTheBoxInsteadOfTheList()
         Dim list As frmModifiko = OpenList(4)
 
