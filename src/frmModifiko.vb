@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Imports System.Threading
 
 Public Class frmModifiko
-    Private Sub frmKerko_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmModifiko_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Language()
 
@@ -92,7 +92,7 @@ Public Class frmModifiko
 
     End Sub
 
-    Private Sub btnKerkoF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKerko.Click
+    Private Sub btnKerko_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKerko.Click
 
 
         Dim strkerko As String
