@@ -10,11 +10,9 @@ Public Class frmModifiko
 
 
         DataGridView1.Width = Me.Width - 100
-        Dim xq As Integer = (Me.Width) / 2
-        Dim yq13 As Integer = lblModifikoKlient.Width / 2
-        Dim finaly13 As Integer = xq - yq13
-        Dim finaly23 As Integer = 9
-        lblModifikoKlient.Location = New Point(finaly13, finaly23)
+        Dim halfFormWidth As Integer = Me.Width / 2
+        Dim halfTitleWidth As Integer = lblModifikoKlient.Width / 2
+        lblModifikoKlient.Location = New Point(halfFormWidth - halfTitleWidth, 9)
 
         btnAfishojiTeGjithe.Location = New Point(DataGridView1.Width - 100, 84)
 
@@ -58,9 +56,8 @@ Public Class frmModifiko
 
 
         kushti = 0
-        Dim x As Integer = Me.Width
-        Dim y As Integer = 244
-        lblModifikoKlient.Left = CInt(x / 2 - y / 2)
+        Dim titleWidth As Integer = 244
+        lblModifikoKlient.Left = CInt(Me.Width / 2 - titleWidth / 2)
 
         rowheader("frmModifiko")
 
