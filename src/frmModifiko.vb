@@ -96,12 +96,8 @@ Public Class frmModifiko
         strkerko = txtKerkoF.Text
         Dim dta As OleDbDataAdapter
         Dim dt As DataTable
-        Dim ds As DataSet
 
         dt = New DataTable
-        ds = New DataSet
-        ds.Tables.Add(dt)
-        dta = New OleDbDataAdapter
 
         con.Open()
         ' OleDb matches ? by position, not by name, so the two parameters must be added in this

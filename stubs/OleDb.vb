@@ -55,9 +55,6 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
         Public Property SelectCommand As OleDbCommand
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
             SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
         End Sub
